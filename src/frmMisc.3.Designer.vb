@@ -1,0 +1,55 @@
+Partial Class frmMisc
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtDI4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI16 As System.Windows.Forms.TextBox
+    Friend WithEvents lblDI15 As System.Windows.Forms.Label
+    Friend WithEvents lblDI14 As System.Windows.Forms.Label
+    Friend WithEvents lblDI13 As System.Windows.Forms.Label
+    Friend WithEvents lblDI12 As System.Windows.Forms.Label
+    Friend WithEvents lblDI11 As System.Windows.Forms.Label
+    Friend WithEvents lblDI10 As System.Windows.Forms.Label
+    Friend WithEvents lblDI9 As System.Windows.Forms.Label
+    Friend WithEvents lblDI8 As System.Windows.Forms.Label
+    Friend WithEvents lblDI23 As System.Windows.Forms.Label
+    Friend WithEvents lblDI22 As System.Windows.Forms.Label
+    Friend WithEvents lblDI21 As System.Windows.Forms.Label
+    Friend WithEvents lblDI20 As System.Windows.Forms.Label
+    Friend WithEvents lblDI19 As System.Windows.Forms.Label
+    Friend WithEvents lblDI18 As System.Windows.Forms.Label
+    Friend WithEvents lblDI17 As System.Windows.Forms.Label
+    Friend WithEvents lblDI16 As System.Windows.Forms.Label
+    Friend WithEvents lblDI31 As System.Windows.Forms.Label
+    Friend WithEvents lblDI30 As System.Windows.Forms.Label
+    Friend WithEvents lblDI29 As System.Windows.Forms.Label
+    Friend WithEvents lblDI28 As System.Windows.Forms.Label
+    Friend WithEvents lblDI27 As System.Windows.Forms.Label
+    Friend WithEvents lblDI26 As System.Windows.Forms.Label
+    Friend WithEvents lblDI25 As System.Windows.Forms.Label
+    Friend WithEvents lblDI24 As System.Windows.Forms.Label
+    Friend WithEvents txtDI31 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI30 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI29 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI28 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI27 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI26 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI25 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI24 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI23 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI22 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI21 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI20 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI19 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI18 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDI17 As System.Windows.Forms.TextBox
+    Friend WithEvents TabAI As System.Windows.Forms.TabPage
+    Friend WithEvents TabAQ As System.Windows.Forms.TabPage
+    Friend WithEvents txtDQ15 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDQ14 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDQ13 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDQ12 As System.Windows.Forms.TextBox
+    Friend WithEvents txtDQ11 As System.Windows.Forms.TextBox
+End Class

@@ -179,6 +179,9 @@ Public Class frmMain
     End Sub
 
     Private Sub MenuItemStation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemStation.Click
+        ' The new view gets its MDI parent before it is shown: Mono hangs when Load sets the parent
+        ' of a view shown into a visible main window.
+        If g_frmActiveForm IsNot My.Forms.m_frmStation Then frmStation.MdiParent = Me
         If g_frmActiveForm Is My.Forms.m_frmConnect Then
             LockWindowUpdate(Me.Handle.ToInt64)
             ' The connect view is only hidden and keeps its state. The station, server and misc
@@ -204,6 +207,7 @@ Public Class frmMain
     End Sub
 
     Private Sub MenuItemServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemServer.Click
+        If g_frmActiveForm IsNot My.Forms.m_frmServer Then frmServer.MdiParent = Me
         If g_frmActiveForm Is My.Forms.m_frmConnect Then
             LockWindowUpdate(Me.Handle.ToInt64)
             frmServer.Show()
@@ -227,6 +231,7 @@ Public Class frmMain
     End Sub
 
     Private Sub MenuItemMisc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemMisc.Click
+        If g_frmActiveForm IsNot My.Forms.m_frmMisc Then frmMisc.MdiParent = Me
         If g_frmActiveForm Is My.Forms.m_frmConnect Then
             LockWindowUpdate(Me.Handle.ToInt64)
             frmMisc.Show()

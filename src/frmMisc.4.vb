@@ -23,7 +23,7 @@ Partial Public Class frmMisc
         strType = Month(Now)
         strData = strData & Microsoft.VisualBasic.Right("000" & Hex(strType), 4)
 
-        strType = Day(Now)
+        strType = Microsoft.VisualBasic.Day(Now)
         strData = strData & Microsoft.VisualBasic.Right("000" & Hex(strType), 4)
 
         strType = Hour(Now)

@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports WStationPro
+Imports WStationPro.My
+Imports Timer = System.Windows.Forms.Timer
+Imports Application = System.Windows.Forms.Application
+
+' Runs the program's forms the way the program joins them, each test on a thread of its own: the
+' forms' default instances (My.Forms) belong to a thread, so every test starts the program anew.
+Module Harness
+
+    Public Sub RunProgram(ByVal test As Action(Of frmMain))
+        Dim failure As Exception = Nothing
+        Dim thread As New Thread(
+            Sub()
+                Try
+                    For Each sFile As String In Directory.GetFiles(Path.Combine(Application.StartupPath, "pristine"))
+                        File.Copy(sFile, Path.Combine(Application.StartupPath, Path.GetFileName(sFile)), True)
+                    Next
+                    test(StartMain())
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    StopProgram()
+                End Try
+            End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ' Shows the main window as My.Application does; its Load opens the databases and the Connect view.
+    Public Function StartMain() As frmMain
+        MyProject.Forms.frmMain.Show()
+        Pump()
+        Return MyProject.Forms.frmMain
+    End Function
+
+    ' Leaves the program without the exit question: disconnects, closes the databases and the forms.
+    Public Sub StopProgram()
+        If g_isUdpConnected Then MyProject.Forms.frmConnect.cmdConnect.PerformClick()
+        If g_cnConnection IsNot Nothing Then g_cnConnection.Close()
+        g_cnConnection = Nothing
+        For Each form As Form In New List(Of Form)(Linq.Enumerable.Cast(Of Form)(Application.OpenForms))
+            form.Dispose()
+        Next
+    End Sub
+
+    ' Lets the forms handle what is queued for them, timers included, for the given time.
+    Public Sub Pump(Optional ByVal iMilliseconds As Integer = 100)
+        Dim dtEnd As Date = Now.AddMilliseconds(iMilliseconds)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While Now < dtEnd
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action and answers the message box it shows with the button sButton; gives the
+    ''' message's text, or Nothing when no message box came up.
+    ''' </summary>
+    Public Function AnswerMsgBox(ByVal sButton As String, ByVal action As Action) As String
+        Dim sText As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each form As Form In Application.OpenForms
+                    If form.GetType.Name = "MessageBoxForm" Then
+                        timer.Stop()
+                        sText = Trim(CStr(Field(form, "msgbox_text")))
+                        For Each button As Button In CType(Field(form, "buttons"), Button())
+                            If button IsNot Nothing AndAlso button.Text = sButton Then button.PerformClick()
+                        Next
+                        Exit Sub
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return sText
+    End Function
+
+    Private Function Field(ByVal target As Object, ByVal sName As String) As Object
+        Return target.GetType.GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
+    End Function
+
+End Module

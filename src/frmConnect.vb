@@ -223,7 +223,7 @@ Public Class frmConnect
         Dim iLocalPort As Integer = Int32.Parse(2000)
 
         sIP = GetIP(cboAdapter.Text)
-        sRemoteIP = "192.169.1.1"
+        sRemoteIP = My.Settings.ControllerIP
 
         g_ReceEndPoint = Nothing
         ' The receive end point pairs the chosen adapter's address with local port 2000.

@@ -373,6 +373,11 @@ Private Sub SSTabAlias_SelectedIndexChanged(ByVal sender As System.Object, ByVal
     End If
 End Sub
 
+' The About and Alias tabs poll through this timer, which keeps the lamp current.
+Private Sub TimerPolling_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPolling.Tick
+    Call ReadServerInfo
+End Sub
+
 ''' <summary>
 ''' Polls the station once and counts consecutive failures in g_iDisconnectedCount.
 ''' </summary>

@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.IO
 Imports System.Reflection
 Imports System.Threading
@@ -40,7 +41,10 @@ Module Harness
 
     ' Leaves the program without the exit question: disconnects, closes the databases and the forms.
     Public Sub StopProgram()
-        If g_isUdpConnected Then MyProject.Forms.frmConnect.cmdConnect.PerformClick()
+        If g_isUdpConnected Then
+            MyProject.Forms.frmMain.MenuItemConnect.PerformClick()
+            MyProject.Forms.frmConnect.cmdConnect.PerformClick()
+        End If
         If g_cnConnection IsNot Nothing Then g_cnConnection.Close()
         g_cnConnection = Nothing
         For Each form As Form In New List(Of Form)(Linq.Enumerable.Cast(Of Form)(Application.OpenForms))
@@ -81,6 +85,29 @@ Module Harness
         action()
         timer.Dispose()
         Return sText
+    End Function
+
+    ' The controller stand-in (stubs/Controller), serving stations 1 and 3 on this machine.
+    Private m_controller As Process
+
+    Public Sub StartController()
+        MySettings.Default("ControllerIP") = "127.0.0.1"
+        m_controller = Process.Start(New ProcessStartInfo("mono", "Controller.exe 1 3") With {
+            .WorkingDirectory = Application.StartupPath, .UseShellExecute = False, .RedirectStandardOutput = True})
+        m_controller.StandardOutput.ReadLine()
+    End Sub
+
+    Public Sub StopController()
+        m_controller.Kill()
+        m_controller.WaitForExit()
+    End Sub
+
+    ' Connects the Connect view through the loopback adapter to the given station ID.
+    Public Function ConnectTo(ByVal sStationID As String) As String
+        Dim connect As frmConnect = MyProject.Forms.frmConnect
+        connect.cboAdapter.Text = "lo"
+        connect.cboID.SelectedItem = sStationID
+        Return AnswerMsgBox("OK", Sub() connect.cmdConnect.PerformClick())
     End Function
 
     Private Function Field(ByVal target As Object, ByVal sName As String) As Object

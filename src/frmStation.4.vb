@@ -241,32 +241,32 @@ Partial Public Class frmStation
 
 #Region "Analog - Read"
     ''' <summary>
-    ''' Analog inputs are recorded with "AI" and "I" plus the channel number, the same pattern the
+    ''' Analog inputs are recorded with "AI" and "AI" plus the channel number, the same pattern the
     ''' outputs use with "DQ" and "Q".
     ''' </summary>
     Private Sub lblAI0_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI0.DoubleClick
-        UpdateDB("AI", "I", 0)
+        UpdateDB("AI", "AI", 0)
     End Sub
     Private Sub lblAI1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI1.DoubleClick
-        UpdateDB("AI", "I", 1)
+        UpdateDB("AI", "AI", 1)
     End Sub
     Private Sub lblAI2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI2.DoubleClick
-        UpdateDB("AI", "I", 2)
+        UpdateDB("AI", "AI", 2)
     End Sub
     Private Sub lblAI3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI3.DoubleClick
-        UpdateDB("AI", "I", 3)
+        UpdateDB("AI", "AI", 3)
     End Sub
     Private Sub lblAI4_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI4.DoubleClick
-        UpdateDB("AI", "I", 4)
+        UpdateDB("AI", "AI", 4)
     End Sub
     Private Sub lblAI5_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI5.DoubleClick
-        UpdateDB("AI", "I", 5)
+        UpdateDB("AI", "AI", 5)
     End Sub
     Private Sub lblAI6_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI6.DoubleClick
-        UpdateDB("AI", "I", 6)
+        UpdateDB("AI", "AI", 6)
     End Sub
     Private Sub lblAI7_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI7.DoubleClick
-        UpdateDB("AI", "I", 7)
+        UpdateDB("AI", "AI", 7)
     End Sub
 #End Region
 

@@ -65,6 +65,8 @@ Partial Public Class frmStation
             ' Parses the 4 characters as hex, so "03E8" becomes 1000.
             arrAI(intI).Text = Val("&H" & strTemp)
         Next
+        ' A new value raises TextChanged, which stops polling as for a typed value; this poll goes on.
+        TimerPolling.Enabled = True
     End Sub
     ''' <summary>
     ''' Polling stops while connected and loaded, so the next poll does not overwrite the box. SetAI
@@ -124,16 +126,16 @@ Partial Public Class frmStation
         TimerPolling.Enabled = True
     End Sub
     Private Sub lblAQ0_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAQ0.DoubleClick
-        UpdateDB("AQ", "Q", 0)
+        UpdateDB("AQ", "AQ", 0)
     End Sub
     Private Sub lblAQ1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAQ1.DoubleClick
-        UpdateDB("AQ", "Q", 1)
+        UpdateDB("AQ", "AQ", 1)
     End Sub
     Private Sub lblAQ2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAQ2.DoubleClick
-        UpdateDB("AQ", "Q", 2)
+        UpdateDB("AQ", "AQ", 2)
     End Sub
     Private Sub lblAQ3_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAQ3.DoubleClick
-        UpdateDB("AQ", "Q", 3)
+        UpdateDB("AQ", "AQ", 3)
     End Sub
     ''' <summary>
     ''' Output boxes cannot be edited from the keyboard. Every key is swallowed and a message is

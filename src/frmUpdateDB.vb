@@ -20,6 +20,8 @@ Public Class frmUpdateDB
                 intMsg = MsgBox(LoadLangString("0090") & Space(8), MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "WStation-Pro")
                 If intMsg = MsgBoxResult.No Then Exit Sub
             End If
+            ' Closing first ends the modal loop, which lets Mono enable the other windows again.
+            Me.Close()
             Me.Dispose()
         End If
     End Sub
@@ -78,6 +80,7 @@ Public Class frmUpdateDB
             intMsg = MsgBox(LoadLangString("0090") & Space(8), MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "WStation-Pro")
             If intMsg = MsgBoxResult.No Then Exit Sub
         End If
+        Me.Close()
         Me.Dispose()
     End Sub
 

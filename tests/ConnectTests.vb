@@ -4,15 +4,7 @@ Imports WStationPro.My
 ' Jobs 6, 7, 8 and 16: connect, disconnect and the lamp, against the controller stand-in.
 <Collection("Program")>
 Public Class ConnectTests
-    Implements IDisposable
-
-    Public Sub New()
-        StartController()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        StopController()
-    End Sub
+    Inherits WithController
 
     <Fact>
     Public Sub ConnectReadsTheServerAndStoresTheStationID()

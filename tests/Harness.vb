@@ -67,16 +67,25 @@ Module Harness
     ''' </summary>
     Public Function AnswerMsgBox(ByVal sButton As String, ByVal action As Action) As String
         Dim sText As String = Nothing
+        OnModal("MessageBoxForm",
+            Sub(box)
+                sText = Trim(CStr(Field(box, "msgbox_text")))
+                For Each button As Button In CType(Field(box, "buttons"), Button())
+                    If button IsNot Nothing AndAlso button.Text = sButton Then button.PerformClick()
+                Next
+            End Sub, action)
+        Return sText
+    End Function
+
+    ' Runs the action; when it opens a modal form of the type named, the handler gets that form.
+    Public Sub OnModal(ByVal sTypeName As String, ByVal handler As Action(Of Form), ByVal action As Action)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 For Each form As Form In Application.OpenForms
-                    If form.GetType.Name = "MessageBoxForm" Then
+                    If form.GetType.Name = sTypeName AndAlso form.Visible Then
                         timer.Stop()
-                        sText = Trim(CStr(Field(form, "msgbox_text")))
-                        For Each button As Button In CType(Field(form, "buttons"), Button())
-                            If button IsNot Nothing AndAlso button.Text = sButton Then button.PerformClick()
-                        Next
+                        handler(form)
                         Exit Sub
                     End If
                 Next
@@ -84,7 +93,15 @@ Module Harness
         timer.Start()
         action()
         timer.Dispose()
-        Return sText
+    End Sub
+
+    ' Raises a control's event the way Windows Forms does, e.g. Raise(label, "OnDoubleClick", EventArgs.Empty).
+    Public Sub Raise(ByVal control As Control, ByVal sMethod As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+    End Sub
+
+    Public Function Field(ByVal target As Object, ByVal sName As String) As Object
+        Return target.GetType.GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 
     ' The controller stand-in (stubs/Controller), serving stations 1 and 3 on this machine.
@@ -110,8 +127,17 @@ Module Harness
         Return AnswerMsgBox("OK", Sub() connect.cmdConnect.PerformClick())
     End Function
 
-    Private Function Field(ByVal target As Object, ByVal sName As String) As Object
-        Return target.GetType.GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
-    End Function
-
 End Module
+
+' A test with the controller stand-in running, started anew for each test.
+Public MustInherit Class WithController
+    Implements IDisposable
+
+    Protected Sub New()
+        StartController()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopController()
+    End Sub
+End Class

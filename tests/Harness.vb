@@ -97,7 +97,7 @@ Module Harness
 
     ' Raises a control's event the way Windows Forms does, e.g. Raise(label, "OnDoubleClick", EventArgs.Empty).
     Public Sub Raise(ByVal control As Control, ByVal sMethod As String, ByVal args As EventArgs)
-        GetType(Control).GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+        control.GetType.GetMethod(sMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
     End Sub
 
     Public Function Field(ByVal target As Object, ByVal sName As String) As Object

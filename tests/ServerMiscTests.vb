@@ -1,0 +1,148 @@
+Imports WStationPro
+Imports WStationPro.My
+
+' Jobs 13 to 15: the Server view and the Misc view, against the controller stand-in.
+<Collection("Program")>
+Public Class ServerMiscTests
+    Inherits WithController
+
+    ' The value cell beside the label sLabel in a Server grid.
+    Private Function Cell(ByVal grid As DataGridView, ByVal sLabel As String) As Object
+        For Each row As DataGridViewRow In grid.Rows
+            For iColumn As Integer = 0 To 14 Step 2
+                If CStr(row.Cells(iColumn).Value) = sLabel Then Return row.Cells(iColumn + 1).Value
+            Next
+        Next
+        Throw New ArgumentException("no cell " & sLabel)
+    End Function
+
+    <Fact>
+    Public Sub ServerPagesShowTheirCoilsAndRegisters()
+        RunProgram(
+            Sub(main)
+                ConnectTo("1")
+                Modbus05H_RTU(1, 3, "FF")
+                Modbus05H_RTU(1, 256 + 15, "FF")
+                Modbus05H_RTU(1, 384 + 10, "FF")
+                Modbus05H_RTU(1, 640 + 7, "FF")
+                Modbus06H_RTU(1, 500 + 1, "123")
+                Modbus06H_RTU(1, 564 + 3, "45")
+                Modbus06H_RTU(1, 596 + 8, "77")
+                Modbus06H_RTU(1, 852 + 255, "99")
+
+                main.MenuItemServer.PerformClick()
+                Dim server As frmServer = MyProject.Forms.frmServer
+                Pump(1300)
+                Assert.Equal({"0", "1", "0"}, {Cell(server.GridDI, "I2"), Cell(server.GridDI, "I3"), Cell(server.GridDI, "I31")})
+                Assert.Equal(Color.Red, server.GridDI.Rows(0).Cells(7).Style.ForeColor)
+
+                ' Only the page shown is polled.
+                Modbus05H_RTU(1, 3, "00")
+                server.SSTabDigital.SelectedIndex = 1
+                Pump(1300)
+                Assert.Equal("1", Cell(server.GridDQ, "Q15"))
+                Assert.Equal("1", Cell(server.GridDI, "I3"))
+
+                ' Flags: Top is M0-M255 from coil 384, Bottom M256-M511 from coil 640.
+                server.SSTabDigital.SelectedIndex = 2
+                Pump(1300)
+                Assert.Equal({"1", "0"}, {Cell(server.GridDFlag, "M10"), Cell(server.GridDFlag, "M7")})
+                server.optDigitalFlagBottom.PerformClick()
+                Assert.Equal("M256", server.GridDFlag.Rows(0).Cells(0).Value)
+                Assert.Equal("M511", server.GridDFlag.Rows(31).Cells(14).Value)
+                Pump(1300)
+                Assert.Equal({"1", "0"}, {Cell(server.GridDFlag, "M263"), Cell(server.GridDFlag, "M266")})
+
+                server.SSTabServer.SelectedIndex = 1
+                Pump(1300)
+                Assert.Equal({0, 123}, {Cell(server.GridAI, "AI0"), Cell(server.GridAI, "AI1")})
+                server.SSTabAnalog.SelectedIndex = 1
+                Pump(1300)
+                Assert.Equal(45, Cell(server.GridAQ, "AQ3"))
+                server.SSTabAnalog.SelectedIndex = 2
+                Pump(1300)
+                Assert.Equal(77, Cell(server.GridAFlag, "AM8"))
+                server.optAnalogFlagBottom.PerformClick()
+                Pump(1300)
+                Assert.Equal({0, 99}, {Cell(server.GridAFlag, "AM264"), Cell(server.GridAFlag, "AM511")})
+
+                server.SSTabServer.SelectedIndex = 2
+                Assert.Equal("Server - Information", server.Text)
+                Assert.Equal("5188.0000", server.lblType.Text)
+            End Sub)
+    End Sub
+
+    ' The controller's clock as year, month, day, hour, minute (registers 301-305).
+    Private Function ControllerClock() As Integer()
+        Dim sClock As String = Modbus03H_RTU(1, 301, 5, False)
+        Return Enumerable.Range(0, 5).Select(Function(i) GetHexValue(Mid(sClock, i * 4 + 1, 4))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub MiscRTCShowsUpdatesAndSyncsTheControllerClock()
+        RunProgram(
+            Sub(main)
+                ConnectTo("1")
+                ModbusDCH5188_RTU(1, 301, 7, "0001" & "07EE" & "0006" & "000F" & "000A" & "0014" & "001E")
+                main.MenuItemMisc.PerformClick()
+                Dim misc As frmMisc = MyProject.Forms.frmMisc
+                Assert.Equal({"2030", "6", "15", "10", "20"},
+                             {misc.cboControllerRTCYear.Text, misc.cboControllerRTCMonth.Text, misc.cboControllerRTCDay.Text, misc.txtControllerRTCHour.Text, misc.txtControllerRTCMin.Text})
+                Dim iSecond As Integer = misc.txtControllerRTCSec.Text
+                Pump(2200)
+                Assert.NotEqual(iSecond, CInt(misc.txtControllerRTCSec.Text))
+                Assert.False(misc.cmdControllerUpdateRTC.Enabled)
+
+                ' Choosing a year is an edit: Restore reads the clock back.
+                Raise(misc.cboControllerRTCYear, "OnDropDown", EventArgs.Empty)
+                misc.cboControllerRTCYear.Text = "2031"
+                Assert.True(misc.cmdControllerRestoreRTC.Enabled)
+                Assert.Equal("OK", AnswerMsgBox("OK", Sub() misc.cmdControllerRestoreRTC.PerformClick()))
+                Assert.Equal("2030", misc.cboControllerRTCYear.Text)
+
+                ' Update writes the fields; a day the month does not have is refused.
+                Raise(misc.cboControllerRTCMonth, "OnDropDown", EventArgs.Empty)
+                misc.cboControllerRTCMonth.Text = "2"
+                Raise(misc.cboControllerRTCDay, "OnDropDown", EventArgs.Empty)
+                misc.cboControllerRTCDay.Text = "30"
+                Assert.Equal("""February 30, 2030""  is not a valid date", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
+                Assert.Equal({2030, 6, 15, 10, 20}, ControllerClock())
+                Raise(misc.cboControllerRTCDay, "OnDropDown", EventArgs.Empty)
+                misc.cboControllerRTCDay.Text = "28"
+                Assert.Equal("OK", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
+                Assert.Equal({2030, 2, 28, 10, 20}, ControllerClock())
+                Assert.False(misc.cmdControllerUpdateRTC.Enabled)
+
+                ' Sync writes the PC's clock.
+                Assert.Equal("OK", AnswerMsgBox("OK", Sub() misc.cmdControllerSyncRTC.PerformClick()))
+                Assert.Equal({Now.Year, Now.Month, Now.Day, Now.Hour}, ControllerClock().Take(4))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MiscAliasEditsReachTheStationView()
+        RunProgram(
+            Sub(main)
+                ConnectTo("1")
+                main.MenuItemMisc.PerformClick()
+                Dim misc As frmMisc = MyProject.Forms.frmMisc
+                misc.SSTabMisc.SelectedIndex = 1
+                Assert.Equal("I4", misc.txtDI4.Text)
+                Assert.False(misc.txtDI4.ReadOnly)
+
+                misc.txtDI4.Text = " Motor "
+                Raise(misc.txtDI4, "OnLostFocus", EventArgs.Empty)
+                Assert.Equal("Motor", misc.txtDI4.Text)
+                misc.txtAQ2.Text = "   "
+                Raise(misc.txtAQ2, "OnLostFocus", EventArgs.Empty)
+                Assert.Equal("AQ2", misc.txtAQ2.Text)
+                misc.txtDQ7.Text = "Lamp"
+                Raise(misc.txtDQ7, "OnLostFocus", EventArgs.Empty)
+
+                main.MenuItemStation.PerformClick()
+                Dim station As frmStation = MyProject.Forms.frmStation
+                Assert.Equal({"Motor", "Lamp", "AQ2"}, {station.lblDI4.Text, station.lblDQ7.Text, station.lblAQ2.Text})
+            End Sub)
+    End Sub
+
+End Class

@@ -19,6 +19,9 @@ Module Harness
                     For Each sFile As String In Directory.GetFiles(Path.Combine(Application.StartupPath, "pristine"))
                         File.Copy(sFile, Path.Combine(Application.StartupPath, Path.GetFileName(sFile)), True)
                     Next
+                    ' Set by earlier tests in this process; a new process starts with them at 0.
+                    g_iDigitalHead = 0
+                    g_iAnalogHead = 0
                     test(StartMain())
                 Catch ex As Exception
                     failure = ex

@@ -72,16 +72,22 @@ Public Class ConnectTests
                 Pump(1500)
                 Assert.Equal("Polling", main.Status2.Text)
 
-                StopController()
-                Pump(4000)
-                Assert.Equal("Polling", main.Status2.Text)
-                Pump(6000)
-                Assert.Equal("Disconnected", main.Status2.Text)
-
-                StartController()
-                Pump(2500)
-                Assert.Equal("Polling", main.Status2.Text)
+                LampFollowsTheController(main)
             End Sub)
+    End Sub
+
+    ' Stops the controller: the lamp turns red after five failed polls, not before; then starts
+    ' it again: the lamp turns green.
+    Private Sub LampFollowsTheController(ByVal main As frmMain)
+        StopController()
+        Pump(4000)
+        Assert.Equal("Polling", main.Status2.Text)
+        Pump(6000)
+        Assert.Equal("Disconnected", main.Status2.Text)
+
+        StartController()
+        Pump(2500)
+        Assert.Equal("Polling", main.Status2.Text)
     End Sub
 
     <Fact>
@@ -94,12 +100,7 @@ Public Class ConnectTests
                 MyProject.Forms.frmMisc.SSTabMisc.SelectedIndex = 2
                 Assert.False(main.TimerPolling.Enabled)
 
-                StopController()
-                Pump(10000)
-                Assert.Equal("Disconnected", main.Status2.Text)
-                StartController()
-                Pump(2500)
-                Assert.Equal("Polling", main.Status2.Text)
+                LampFollowsTheController(main)
             End Sub)
     End Sub
 

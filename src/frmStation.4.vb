@@ -241,8 +241,8 @@ Partial Public Class frmStation
 
 #Region "Analog - Read"
     ''' <summary>
-    ''' Analog inputs are recorded with "AI" and "AI" plus the channel number, the same pattern the
-    ''' outputs use with "DQ" and "Q".
+    ''' Analog inputs are recorded in table AI with the head "AI" plus the channel number, the same
+    ''' pattern the outputs use with "DQ" and "Q".
     ''' </summary>
     Private Sub lblAI0_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblAI0.DoubleClick
         UpdateDB("AI", "AI", 0)

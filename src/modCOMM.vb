@@ -9,7 +9,7 @@ Module modCOMM
     ''' <summary>
     ''' The Modbus CRC-16 (polynomial A001h, start FFFFh) of the first iCount bytes.
     ''' </summary>
-    Public Function CRC16(ByVal arrData() As Byte, ByVal iCount As Integer) As Integer
+    Private Function CRC16(ByVal arrData() As Byte, ByVal iCount As Integer) As Integer
         Dim iCRC As Integer = &HFFFF
         For i As Integer = 0 To iCount - 1
             iCRC = iCRC Xor arrData(i)

@@ -84,14 +84,14 @@ Partial Public Class frmMisc
         m_flgControllerRTCTextChanged = True
         m_i1188FocusOnWho = 1
         
-        ' This snapshot is the baseline that the TextChanged handler compares against.
+        ' This snapshot is the baseline that TextChanged and DropDownClosed compare against.
         m_sControllerRTCYear = cboControllerRTCYear.Text
 
     End Sub
 
     Private Sub cboControllerRTCYear_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboControllerRTCYear.DropDownClosed
         
-        m_flgControllerRTCTextChanged = False
+        If cboControllerRTCYear.Text = m_sControllerRTCYear Then m_flgControllerRTCTextChanged = False
 
     End Sub
 
@@ -150,14 +150,14 @@ Partial Public Class frmMisc
         m_flgControllerRTCTextChanged = True
         m_i1188FocusOnWho = 2
 
-        ' This snapshot is the baseline that the month TextChanged handler compares against.
+        ' The month's TextChanged and DropDownClosed compare against this snapshot.
         m_sControllerRTCMonth = cboControllerRTCMonth.Text
 
     End Sub
 
     Private Sub cboControllerRTCMonth_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboControllerRTCMonth.DropDownClosed
 
-        m_flgControllerRTCTextChanged = False
+        If cboControllerRTCMonth.Text = m_sControllerRTCMonth Then m_flgControllerRTCTextChanged = False
 
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public Class frmMisc
             m_flgPressDelMonth = False
             If eventArgs.KeyCode <> Keys.Up And eventArgs.KeyCode <> Keys.Down Then Exit Sub
             If cboControllerRTCMonth.Text = "1" And eventArgs.KeyCode = Keys.Up Then Exit Sub
-            If cboControllerRTCMonth.Text = "31" And eventArgs.KeyCode = Keys.Down Then Exit Sub
+            If cboControllerRTCMonth.Text = "12" And eventArgs.KeyCode = Keys.Down Then Exit Sub
             m_flgControllerRTCTextChanged = True
             m_i1188FocusOnWho = 2
         End If
@@ -206,14 +206,14 @@ Partial Public Class frmMisc
         m_flgControllerRTCTextChanged = True
         m_i1188FocusOnWho = 3
 
-        ' This snapshot is the baseline that the day TextChanged handler compares against.
+        ' The day's TextChanged and DropDownClosed compare against this snapshot.
         m_sControllerRTCDay = cboControllerRTCDay.Text
 
     End Sub
 
     Private Sub cboControllerRTCDay_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboControllerRTCDay.DropDownClosed
 
-        m_flgControllerRTCTextChanged = False
+        If cboControllerRTCDay.Text = m_sControllerRTCDay Then m_flgControllerRTCTextChanged = False
 
     End Sub
     

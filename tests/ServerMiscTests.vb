@@ -78,39 +78,48 @@ Public Class ServerMiscTests
         Return Enumerable.Range(0, 5).Select(Function(i) GetHexValue(Mid(sClock, i * 4 + 1, 4))).ToArray()
     End Function
 
+    ' Picks sText from a list as Mono's list does: DropDown, the selection (TextChanged), DropDownClosed.
+    Private Sub Pick(ByVal list As ComboBox, ByVal sText As String)
+        Raise(list, "OnDropDown", EventArgs.Empty)
+        list.Text = sText
+        Raise(list, "OnDropDownClosed", EventArgs.Empty)
+    End Sub
+
     <Fact>
     Public Sub MiscRTCShowsUpdatesAndSyncsTheControllerClock()
         RunProgram(
             Sub(main)
                 ConnectTo("1")
-                ModbusDCH5188_RTU(1, 301, 7, "0001" & "07EE" & "0006" & "000F" & "000A" & "0014" & "001E")
+                ModbusDCH5188_RTU(1, 301, 7, "0001" & "07EE" & "000C" & "000F" & "000A" & "0014" & "001E")
                 main.MenuItemMisc.PerformClick()
                 Dim misc As frmMisc = MyProject.Forms.frmMisc
-                Assert.Equal({"2030", "6", "15", "10", "20"},
+                Assert.Equal({"2030", "12", "15", "10", "20"},
                              {misc.cboControllerRTCYear.Text, misc.cboControllerRTCMonth.Text, misc.cboControllerRTCDay.Text, misc.txtControllerRTCHour.Text, misc.txtControllerRTCMin.Text})
                 Dim iSecond As Integer = misc.txtControllerRTCSec.Text
+                ' Down at the last month changes nothing: the clock goes on refreshing.
+                Raise(misc.cboControllerRTCMonth, "OnKeyDown", New KeyEventArgs(Keys.Down))
                 Pump(2200)
                 Assert.NotEqual(iSecond, CInt(misc.txtControllerRTCSec.Text))
                 Assert.False(misc.cmdControllerUpdateRTC.Enabled)
 
                 ' Choosing a year is an edit: Restore reads the clock back.
-                Raise(misc.cboControllerRTCYear, "OnDropDown", EventArgs.Empty)
-                misc.cboControllerRTCYear.Text = "2031"
+                Pick(misc.cboControllerRTCYear, "2031")
                 Assert.True(misc.cmdControllerRestoreRTC.Enabled)
                 Assert.Equal("OK", AnswerMsgBox("OK", Sub() misc.cmdControllerRestoreRTC.PerformClick()))
                 Assert.Equal("2030", misc.cboControllerRTCYear.Text)
 
-                ' Update writes the fields; a day the month does not have is refused.
-                Raise(misc.cboControllerRTCMonth, "OnDropDown", EventArgs.Empty)
-                misc.cboControllerRTCMonth.Text = "2"
-                Raise(misc.cboControllerRTCDay, "OnDropDown", EventArgs.Empty)
-                misc.cboControllerRTCDay.Text = "30"
-                Assert.Equal("""February 30, 2030""  is not a valid date", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
-                Assert.Equal({2030, 6, 15, 10, 20}, ControllerClock())
-                Raise(misc.cboControllerRTCDay, "OnDropDown", EventArgs.Empty)
-                misc.cboControllerRTCDay.Text = "28"
+                ' Update writes the fields picked from the lists, as Mono's list raises its events,
+                ' past a clock read; a day the month does not have is refused.
+                Pick(misc.cboControllerRTCYear, "2033")
+                Pick(misc.cboControllerRTCMonth, "2")
+                Pick(misc.cboControllerRTCDay, "30")
+                Pump(1200)
+                Assert.Equal({"2033", "2", "30"}, {misc.cboControllerRTCYear.Text, misc.cboControllerRTCMonth.Text, misc.cboControllerRTCDay.Text})
+                Assert.Equal("""February 30, 2033""  is not a valid date", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
+                Assert.Equal({2030, 12, 15, 10, 20}, ControllerClock())
+                Pick(misc.cboControllerRTCDay, "28")
                 Assert.Equal("OK", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
-                Assert.Equal({2030, 2, 28, 10, 20}, ControllerClock())
+                Assert.Equal({2033, 2, 28, 10, 20}, ControllerClock())
                 Assert.False(misc.cmdControllerUpdateRTC.Enabled)
 
                 ' Sync writes the PC's clock.

@@ -238,6 +238,8 @@ Public Class frmConnect
         Catch ex As System.ArgumentOutOfRangeException
             Return ex.Message
         Catch ex As System.Net.Sockets.SocketException
+            ' A taken port 2000 fails after the send client is open; it is closed again.
+            If g_UdpSendClient IsNot Nothing Then g_UdpSendClient.Close()
             Return ex.Message
         Catch ex As System.Exception
             Return ex.Message

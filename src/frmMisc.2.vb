@@ -201,7 +201,7 @@ Dim p As Integer
         ' AQ) overruns the array. Boxes with no row keep their previous text and ReadOnly state.
         While (rsRecord.Read())
             iID = iID + 1
-            g_arrDITxt(iID).Text = rsRecord("Alias")
+            g_arrDITxt(iID).Text = rsRecord("Alias") & ""
             g_arrDITxt(iID).ReadOnly = False
         End While
         rsRecord.Close()
@@ -212,7 +212,7 @@ Dim p As Integer
         rsRecord = cmdDatabase.ExecuteReader()
         While (rsRecord.Read())
             iID = iID + 1
-            g_arrDQTxt(iID).Text = rsRecord("Alias")
+            g_arrDQTxt(iID).Text = rsRecord("Alias") & ""
             g_arrDQTxt(iID).ReadOnly = False
         End While
         rsRecord.Close()
@@ -223,7 +223,7 @@ Dim p As Integer
         rsRecord = cmdDatabase.ExecuteReader()
         While (rsRecord.Read())
             iID = iID + 1
-            g_arrAITxt(iID).Text = rsRecord("Alias")
+            g_arrAITxt(iID).Text = rsRecord("Alias") & ""
             g_arrAITxt(iID).ReadOnly = False
         End While
         rsRecord.Close()
@@ -234,7 +234,7 @@ Dim p As Integer
         rsRecord = cmdDatabase.ExecuteReader()
         While (rsRecord.Read())
             iID = iID + 1
-            g_arrAQTxt(iID).Text = rsRecord("Alias")
+            g_arrAQTxt(iID).Text = rsRecord("Alias") & ""
             g_arrAQTxt(iID).ReadOnly = False
         End While
         rsRecord.Close()

@@ -585,6 +585,8 @@ Partial Public Class frmMisc
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message & Space(8), MsgBoxStyle.Exclamation, "WStation-Pro")
+        Finally
+            objCmd.Dispose()
         End Try
 
     End Sub
@@ -693,8 +695,8 @@ Partial Public Class frmMisc
         Dim sTmp As String
         Dim sTmp1 As String
 
-        ' The month number becomes an English name so CDate can check "Month d, yyyy". Any value
-        ' other than 1 to 11, including 0 or 13, is treated as December.
+        ' The month number becomes an English name so CDate can check "Month d, yyyy". Any other
+        ' value, such as 0 or 13, stays a number, which CDate refuses.
         Select Case cboControllerRTCMonth.Text
             Case 1
                 sMonth = "January"
@@ -718,23 +720,26 @@ Partial Public Class frmMisc
                 sMonth = "October"
             Case 11
                 sMonth = "November"
-            Case Else
+            Case 12
                 sMonth = "December"
+            Case Else
+                sMonth = cboControllerRTCMonth.Text
         End Select
 
         sDay = cboControllerRTCDay.Text
         sYear = cboControllerRTCYear.Text
-        sRet = sMonth & " " & sDay & ", " & sYear
-        ' On Error Resume Next stays in effect for the rest of this procedure. Any later statement
-        ' that fails, such as Hex on non-numeric text, is skipped, and execution moves on to the
-        ' next line.
+        sRet = sMonth & " " & sDay & ", " & sYear & " " & txtControllerRTCHour.Text & ":" & txtControllerRTCMin.Text & ":" & txtControllerRTCSec.Text
+        ' On Error Resume Next lets the check below read Err. It is turned off after the check, so
+        ' no later statement that fails is skipped.
         On Error Resume Next
-        ' Only the year, month and day are checked. Hour, minute and second are sent as typed.
+        ' The date and the time are checked together, so an hour of 25 or non-numeric text is
+        ' refused before anything is sent.
         dt = CDate(sRet)
         If Err.Number > 0 Then
             MsgBox("""" & sRet & """" & "  is not a valid date" & Space(8), MsgBoxStyle.Exclamation, "WStation-Pro")
             Exit Sub
         End If
+        On Error GoTo 0
 
         sRet = ""
         sTmp = ""

@@ -229,7 +229,7 @@ Partial Public Class frmStation
             ' 16 for DQ, 8 for AI and 4 for AQ.
             Do While drItem.Read()
                 iIndex += 1
-                arrDILbl(iIndex).Text = drItem("Alias")
+                arrDILbl(iIndex).Text = drItem("Alias") & ""
             Loop
 
             drItem.Close()
@@ -241,7 +241,7 @@ Partial Public Class frmStation
 
             Do While drItem.Read()
                 iIndex += 1
-                arrDQLbl(iIndex).Text = drItem("Alias")
+                arrDQLbl(iIndex).Text = drItem("Alias") & ""
             Loop
 
             drItem.Close()
@@ -253,7 +253,7 @@ Partial Public Class frmStation
 
             Do While drItem.Read()
                 iIndex += 1
-                arrAILbl(iIndex).Text = drItem("Alias")
+                arrAILbl(iIndex).Text = drItem("Alias") & ""
             Loop
 
             drItem.Close()
@@ -265,7 +265,7 @@ Partial Public Class frmStation
 
             Do While drItem.Read()
                 iIndex += 1
-                arrAQLbl(iIndex).Text = drItem("Alias")
+                arrAQLbl(iIndex).Text = drItem("Alias") & ""
             Loop
 
             drItem.Close()

@@ -65,6 +65,8 @@ Public Class frmUpdateDB
             Me.Cursor = Cursors.Default
             MsgBox(E1.Message & Space(8), MsgBoxStyle.Exclamation, "WStation-Pro")
             Exit Sub
+        Finally
+            olecmdTemp.Dispose()
         End Try
 
         ' These lines tell frmStation that an alias was saved and update the caller's label

@@ -115,9 +115,14 @@ Public Class ServerMiscTests
                 Pick(misc.cboControllerRTCDay, "30")
                 Pump(1200)
                 Assert.Equal({"2033", "2", "30"}, {misc.cboControllerRTCYear.Text, misc.cboControllerRTCMonth.Text, misc.cboControllerRTCDay.Text})
-                Assert.Equal("""February 30, 2033""  is not a valid date", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
+                Assert.Equal("""February 30, 2033 10:20:" & misc.txtControllerRTCSec.Text & """  is not a valid date", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
                 Assert.Equal({2030, 12, 15, 10, 20}, ControllerClock())
                 Pick(misc.cboControllerRTCDay, "28")
+                ' A time that is no time, such as pasted letters, is refused too.
+                misc.txtControllerRTCHour.Text = "ab"
+                Assert.Equal("""February 28, 2033 ab:20:" & misc.txtControllerRTCSec.Text & """  is not a valid date", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
+                Assert.Equal({2030, 12, 15, 10, 20}, ControllerClock())
+                misc.txtControllerRTCHour.Text = "10"
                 Assert.Equal("OK", AnswerMsgBox("OK", Sub() misc.cmdControllerUpdateRTC.PerformClick()))
                 Assert.Equal({2033, 2, 28, 10, 20}, ControllerClock())
                 Assert.False(misc.cmdControllerUpdateRTC.Enabled)

@@ -43,6 +43,10 @@ Namespace System.Data.OleDb
             Return m_cmd.ExecuteNonQuery()
         End Function
 
+        Public Sub Dispose()
+            m_cmd.Dispose()
+        End Sub
+
         ' Jet binds its ? placeholders by position, whatever the parameters are named.
         Private Sub BindParameters()
             m_cmd.Parameters.Clear()

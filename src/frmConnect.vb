@@ -112,7 +112,7 @@ Public Class frmConnect
             sBuff = Modbus03H_RTU(g_iStationID, 214, 6, False) 'iAddress=214, Quantity=6
             g_strServerSN = sBuff
 
-            ' The reads at 285 and 290 use g_iStationID as it was before this line.
+            ' The reads of registers 212 and 214 use g_iStationID as it was before this line.
             ' cboID_TextChanged also sets it once the form has loaded.
             g_iStationID = cboID.Text
 
@@ -219,8 +219,8 @@ Public Class frmConnect
     Private Function ConnectUdpClient() As String
         Dim sIP As String
         Dim sRemoteIP As String
-        Dim iRemotePort As Integer = Int32.Parse(502)
-        Dim iLocalPort As Integer = Int32.Parse(2000)
+        Dim iRemotePort As Integer = 502
+        Dim iLocalPort As Integer = 2000
 
         sIP = GetIP(cboAdapter.Text)
         sRemoteIP = My.Settings.ControllerIP

@@ -37,7 +37,7 @@ Partial Public Class frmMisc
 
         ' Writes 7 registers starting at 301 in this order: weekday, year, month, day, hour,
         ' minute, second. strData must hold exactly 28 hex digits.
-        strResponse = ModbusDCH5188_RTU(g_iStationID, CStr(301), 7, strData)
+        strResponse = ModbusDCH5188_RTU(g_iStationID, 301, 7, strData)
         ' The call reports its outcome in g_strErrMessage, and "OK" means the write succeeded.
         If g_strErrMessage <> "OK" Then   ''001
             g_iDisconnectedCount = g_iDisconnectedCount + 1

@@ -123,7 +123,7 @@ Partial Public Class frmServer
     ''' registers.
     ''' </summary>
     Private Sub ReadAFlag()
-        Dim iTreshead As Integer, iCount As Integer, iCountY As Integer, iHead As Integer, iTrue As Integer
+        Dim iTreshead As Integer, iCount As Integer, iCountY As Integer, iHead As Integer, iAddress As Integer
         Dim iCountB As Integer, iCountC As Integer
         Dim sTemp1 As String, sTemp2 As String
         Dim sTemp3 As String = ""
@@ -138,7 +138,7 @@ Partial Public Class frmServer
             iHead = 852
         End If
         '
-        iTrue = iHead
+        iAddress = iHead
         iCount = 64 / 4
         For iCountB = 1 To 4
             iHead = iHead + 64
@@ -146,7 +146,7 @@ Partial Public Class frmServer
                 sTemp1 = ""
                 ' This adds about 160 ms of pauses to each refresh.
                 Thread.Sleep(10)
-                sTemp1 = Modbus03H_RTU(g_iStationID, iTrue, iCount, False)
+                sTemp1 = Modbus03H_RTU(g_iStationID, iAddress, iCount, False)
                 If g_strErrMessage <> "OK" Then
                     g_iDisconnectedCount = g_iDisconnectedCount + 1
                     If g_iDisconnectedCount = 1000 Then
@@ -159,7 +159,7 @@ Partial Public Class frmServer
                     g_iDisconnectedCount = 0
                 End If
                 '
-                iTrue = iTrue + iCount
+                iAddress = iAddress + iCount
                 sTemp3 = sTemp3 & sTemp1
             Next iCountC
         Next iCountB

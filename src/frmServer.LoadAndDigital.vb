@@ -2,7 +2,7 @@ Partial Public Class frmServer
     Inherits System.Windows.Forms.Form
 
     Private Sub frmServer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i As Integer, j As Integer, k As Integer, m As Integer, n As Integer, p As Integer, q As Integer, r As Integer, s As Integer, t As Integer
+        Dim i As Integer, j As Integer, k As Integer, m As Integer, n As Integer, p As Integer, q As Integer, r As Integer, s As Integer
 
         Me.MdiParent = frmMain
         Me.WindowState = FormWindowState.Maximized
@@ -263,7 +263,7 @@ Partial Public Class frmServer
     End Sub
 
     Private Sub ReadDI()
-        Dim i As Double, k1 As Integer, f1 As Double, str As String, strResponse As String, j As Integer
+        Dim i As Double, k1 As Integer, f1 As Double, str As String, strResponse As String
         Dim f2 As Double
 
         ' Reads 32 coils from address 0, one per cell of the 4x8 grid; the reply is a hex string
@@ -307,7 +307,7 @@ Partial Public Class frmServer
 
     End Sub
     Private Sub ReadDQ()
-        Dim i As Double, k1 As Integer, f1 As Double, str As String, strResponse As String, j As Integer
+        Dim i As Double, k1 As Integer, f1 As Double, str As String, strResponse As String
         Dim f2 As Double
 
         ' Reads 16 coils from address 256, one per cell of the 2x8 output grid.

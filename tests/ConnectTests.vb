@@ -1,7 +1,7 @@
 Imports WStationPro
 Imports WStationPro.My
 
-' Jobs 6, 7, 8 and 16: connect, disconnect and the lamp, against the controller stand-in.
+' Connect, disconnect and the lamp, against the controller stand-in.
 <Collection("Program")>
 Public Class ConnectTests
     Inherits WithController

@@ -1,7 +1,7 @@
 Imports WStationPro
 Imports WStationPro.My
 
-' Jobs 13 to 15: the Server view and the Misc view, against the controller stand-in.
+' The Server view and the Misc view, against the controller stand-in.
 <Collection("Program")>
 Public Class ServerMiscTests
     Inherits WithController

@@ -1,7 +1,7 @@
 Imports WStationPro
 Imports WStationPro.My
 
-' Jobs 1 to 5: the program started without a controller.
+' The program started without a controller.
 <Collection("Program")>
 Public Class StartTests
 

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Imports WStationPro
 Imports WStationPro.My
 
-' Jobs 9 to 12: the Station view and the alias dialog, against the controller stand-in.
+' The Station view and the alias dialog, against the controller stand-in.
 <Collection("Program")>
 Public Class StationTests
     Inherits WithController
